@@ -37,11 +37,14 @@ Public Class BMRcalcTests
     End Sub
 
     <Fact>
-    Public Sub MaleMetricSedentary()
+    Public Sub MaleMetricSedentaryAndEmptyAge()
         Using form As New BMRcalc()
             form.Show()
             Calculate(form, "70", "175", "30")
             Assert.Equal("2035 / 1730 / 2442", Results(form))
+            ' Text that does not convert, empty included, counts as 0 and the calculation still runs.
+            Calculate(form, "70", "175", "")
+            Assert.Equal("2280 / 1938 / 2736", Results(form))
         End Using
     End Sub
 
@@ -57,15 +60,6 @@ Public Class BMRcalcTests
             Assert.Equal("2588 / 2200 / 3106", Results(form))
             Ctl(form, "RadioButton9").PerformClick()
             Assert.Equal("Kg Cm", Ctl(form, "lblWUnit").Text & " " & Ctl(form, "lblHUnit").Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub EmptyAgeCountsAsZero()
-        Using form As New BMRcalc()
-            form.Show()
-            Calculate(form, "70", "175", "")
-            Assert.Equal("2280 / 1938 / 2736", Results(form))
         End Using
     End Sub
 
