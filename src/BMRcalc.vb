@@ -54,12 +54,18 @@ Public Class BMRcalc
     End Sub
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        ' Text that fails to convert, empty text included, leaves that value at zero and the
-        ' calculation still runs.
+        ' Text that fails to convert, empty text included, clears the results and asks for numbers.
         On Error Resume Next
         Dim Weight As Double = txtWeight.Text
         Dim Height As Double = txtHeight.Text
         Dim Age As Integer = txtAge.Text
+        If Err.Number <> 0 Then
+            txtBMR.Text = ""
+            txtWeightLoss.Text = ""
+            txtWeightGain.Text = ""
+            System.Windows.Forms.MessageBox.Show("Enter numbers for weight, height and age.", Me.Text)
+            Exit Sub
+        End If
 
         ' US input is turned into kilograms and centimetres for the formulas below; 154 lb gives
         ' about 69.85 kg.

@@ -42,9 +42,23 @@ Public Class BMRcalcTests
             form.Show()
             Calculate(form, "70", "175", "30")
             Assert.Equal("2035 / 1730 / 2442", Results(form))
-            ' Text that does not convert, empty included, counts as 0 and the calculation still runs.
-            Calculate(form, "70", "175", "")
-            Assert.Equal("2280 / 1938 / 2736", Results(form))
+            ' Text that does not convert, empty included, clears the results behind a message; the
+            ' first idle moment of the message notes and closes it.
+            Dim message As String = Nothing
+            Dim closeIt As EventHandler = Sub()
+                                              If Application.OpenForms.Count < 2 OrElse message IsNot Nothing Then Return
+                                              message = Application.OpenForms(1).Text
+                                              Application.OpenForms(1).Close()
+                                          End Sub
+            AddHandler Application.Idle, closeIt
+            Try
+                Calculate(form, "70", "175", "")
+            Finally
+                RemoveHandler Application.Idle, closeIt
+            End Try
+            Assert.Equal(form.Text & ":  /  / ", message & ": " & Results(form))
+            Calculate(form, "70", "175", "30")
+            Assert.Equal("2035 / 1730 / 2442", Results(form))
         End Using
     End Sub
 
