@@ -8,7 +8,7 @@ Public Class BMRcalc
         BrowseTo(e.Link.LinkData.ToString())
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BMRcalc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The link data is the address that LinkLabel1_LinkClicked opens.
         LinkLabel1.Links.Add(0, 24, "www.healthy-eating.example")
     End Sub
